@@ -71,8 +71,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=.\SQLExpress;AttachDbFilename=|DataDirectory|\DVDCollectionDatabase.mdf"& _ 
-            ";Integrated Security=True;User Instance=True")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=|DataDirectory|/DVDCollectionDatabase.db")>  _
         Public ReadOnly Property Connection() As String
             Get
                 Return CType(Me("Connection"),String)
