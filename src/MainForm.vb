@@ -96,6 +96,12 @@ Public Class MainForm
     End Sub
 
 
+    Private Sub MainForm_FormClosed(ByVal sender As System.Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        ' Under Mono the tray icon is taken down while the window still stands; left to the form's
+        ' Dispose, its finalizer calls the closed X display at exit, which crashes or hangs the program.
+        Me.NotifyIcon1.Dispose()
+    End Sub
+
     Private Sub HelpAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpAbout.Click
         My.Forms.HelpAbout.Show()
     End Sub
