@@ -43,7 +43,7 @@ Namespace Microsoft.Reporting.WinForms
             m_Grid.Rows.Clear()
             m_Grid.Columns.Clear()
             For Each source As ReportDataSource In LocalReport.DataSources
-                Dim fields = report.Descendants(rdl + "DataSet").Single(Function(d) d.Attribute("Name").Value = source.Name).Descendants(rdl + "Field")
+                Dim fields = report.Descendants(rdl + "DataSet").Single(Function(d) d.Attribute("Name").Value = source.Name).Descendants(rdl + "Field").ToList()
                 For Each field As XElement In fields
                     m_Grid.Columns.Add(field.Attribute("Name").Value, field.Attribute("Name").Value)
                 Next
