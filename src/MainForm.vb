@@ -88,9 +88,7 @@ Public Class MainForm
     ''' there with AddHandler.
     ''' </summary>
     Private Sub ExitButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim MsgBoxResult As MsgBoxResult
-        MsgBoxResult = MsgBox("Are you sure you want to exit My DVD Album?", MsgBoxStyle.OkCancel)
-        If MsgBoxResult = MsgBoxResult.Ok Then
+        If MsgBox("Are you sure you want to exit My DVD Album?", MsgBoxStyle.OkCancel) = MsgBoxResult.Ok Then
             Me.Close()
         End If
     End Sub
